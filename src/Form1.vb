@@ -8,20 +8,31 @@ Public Class Form1
         client.ClientCredentials.Windows.ClientCredential.UserName = "<user>"
         client.ClientCredentials.Windows.ClientCredential.Password = "<password>"
 
-        DataGridView1.DataSource = client.GetCategories()
-        client.Close()
+        Try
+            DataGridView1.DataSource = client.GetCategories()
+            client.Close()
+        Catch
+            client.Abort()
+            Throw
+        End Try
     End Sub
 
     Private Sub btnGetPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetPhoto.Click
         Dim client As New ServiceReference1.TELLERIODataClient("WSHttpBinding_IIBSData", "http://services.example:9595/TELLERIOData/TELLERIODataService.svc")
         Dim ph As Byte()
         ' Asks for an 80 by 80 thumbnail, which fits inside the 122 by 128 picture box.
-        ph = client.GetStockPhotoThumbnail("ACADP--AC->DC", 80, 80)
-        Using dstream As New IO.MemoryStream(ph)
-            PictureBox1.Image = Image.FromStream(dstream)
-            dstream.Close()
-        End Using
-        client.Close()
+        Try
+            ph = client.GetStockPhotoThumbnail("ACADP--AC->DC", 80, 80)
+            ' An image read from a stream needs that stream for its whole life, so the picture box gets a copy.
+            Using dstream As New IO.MemoryStream(ph), photo = Image.FromStream(dstream)
+                PictureBox1.Image = New Bitmap(photo)
+                dstream.Close()
+            End Using
+            client.Close()
+        Catch
+            client.Abort()
+            Throw
+        End Try
 
     End Sub
 End Class
